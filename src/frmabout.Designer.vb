@@ -24,9 +24,9 @@ Partial Class frmabout
 		'cmdclose
 		'
 		Me.cmdclose.Font = New System.Drawing.Font("Georgia", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.cmdclose.Location = New System.Drawing.Point(372, 525)
+		Me.cmdclose.Location = New System.Drawing.Point(352, 525)
 		Me.cmdclose.Name = "cmdclose"
-		Me.cmdclose.Size = New System.Drawing.Size(140, 40)
+		Me.cmdclose.Size = New System.Drawing.Size(180, 40)
 		Me.cmdclose.TabIndex = 1
 		Me.cmdclose.Text = "Close this Window"
 		'

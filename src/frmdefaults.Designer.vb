@@ -83,6 +83,7 @@ Partial Class frmdefaults
 		Me.txttime.Name = "txttime"
 		Me.txttime.Size = New System.Drawing.Size(60, 24)
 		Me.txttime.TabIndex = 0
+		Me.txttime.Text = "-6"
 		'
 		'cmdsave
 		'
@@ -96,7 +97,7 @@ Partial Class frmdefaults
 		'
 		Me.cmdclose.Location = New System.Drawing.Point(720, 16)
 		Me.cmdclose.Name = "cmdclose"
-		Me.cmdclose.Size = New System.Drawing.Size(140, 40)
+		Me.cmdclose.Size = New System.Drawing.Size(160, 40)
 		Me.cmdclose.TabIndex = 22
 		Me.cmdclose.Text = "Close this Window"
 		'
