@@ -402,7 +402,7 @@ Module Module1
         HOLYJDSTR(12) = (Str(Int(XSD)))
         HOLYJD(12) = Int(XSD)
         HOLYRD(12) = Int(XSD) - RDATE
-        If HOLYRD(12) < 0 Then HOLYRDSTR(12) = Format(HOLYRD(12), "0000000") Else : HOLYRDSTR(12) = Format(HOLYRD(12), "+0000000")
+        If HOLYRD(12) < 0 Then HOLYRDSTR(12) = Format(HOLYRD(12), "0000000") Else HOLYRDSTR(12) = Format(HOLYRD(12), "+0000000")
         HOLYGD(12) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(12) = WD(DA)
         JCALSUB()
@@ -413,7 +413,7 @@ Module Module1
         HOLYJD(17) = Str(Int(XSD))
         HOLYJD(17) = Int(XSD)
         HOLYRD(17) = Int(XSD) - RDATE
-        If HOLYRD(17) < 0 Then HOLYRDSTR(17) = Format(HOLYRD(17), "0000000") Else : HOLYRDSTR(17) = Format(HOLYRD(17), "+0000000")
+        If HOLYRD(17) < 0 Then HOLYRDSTR(17) = Format(HOLYRD(17), "0000000") Else HOLYRDSTR(17) = Format(HOLYRD(17), "+0000000")
         HOLYGD(17) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(17) = WD(DA)
         FINDDAY()
@@ -446,10 +446,10 @@ Module Module1
         DJ = BB - DD - Int(30.6001 * EE) + FF
         ' EE counts months from March as 4 to 15. Values 14 and 15 are January and February of the
         ' following year, which also raises YJ.
-        If EE < 13.5 Then MJ = EE - 1 Else : MJ = EE - 13
+        If EE < 13.5 Then MJ = EE - 1 Else MJ = EE - 13
         ' YJ is an astronomical year: 0 is 1 B.C. and earlier years are negative, which the
         ' "+0000" formats show with a sign.
-        If MJ > 2.5 Then YJ = CC - 4716 Else : YJ = CC - 4715
+        If MJ > 2.5 Then YJ = CC - 4716 Else YJ = CC - 4715
         A = Int(XSD) 'find day of the week
         ' The fraction of A / 7 is scaled back to a remainder of 0 to 6, and the + 0.5 absorbs
         ' floating-point error before Int. Example: Int(XSD) = 2451544 leaves 4, plus 2 gives 6,
@@ -650,7 +650,7 @@ Module Module1
         FINDDAY()
         DA = D
         HOLYRD(1) = Int(XSD) - RDATE
-        If HOLYRD(1) < 0 Then HOLYRDSTR(1) = Format(HOLYRD(1), "0000000") Else : HOLYRDSTR(1) = Format(HOLYRD(1), "+0000000")
+        If HOLYRD(1) < 0 Then HOLYRDSTR(1) = Format(HOLYRD(1), "0000000") Else HOLYRDSTR(1) = Format(HOLYRD(1), "+0000000")
         HOLYJD(1) = Str(Int(XSD))
         HOLYGD(1) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(1) = WD(DA)
@@ -665,6 +665,7 @@ Module Module1
         FINDDAY()
         DA = D
         CRH = NRHM
+        NGOLDEN = PGOLDEN + 1
         GOLDEN = NGOLDEN
         DEHIOTH()
         NRHM = CRH
@@ -673,7 +674,7 @@ Module Module1
         DA = D
         HOLYJD(19) = Str(Int(XSD))
         HOLYRD(19) = Int(XSD) - RDATE
-        If HOLYRD(19) < 0 Then HOLYRDSTR(19) = Format(HOLYRD(19), "0000000") Else : HOLYRDSTR(19) = Format(HOLYRD(19), "+0000000")
+        If HOLYRD(19) < 0 Then HOLYRDSTR(19) = Format(HOLYRD(19), "0000000") Else HOLYRDSTR(19) = Format(HOLYRD(19), "+0000000")
         HOLYGD(19) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(19) = WD(DA)
         B = DEH
@@ -732,7 +733,7 @@ Module Module1
         ' 27315 as "+0027315" and -27315 as "-0027315".
         JMONRD(1) = Int(CRHM) - RDATE
 
-        If JMONRD(1) < 0 Then JMONRDSTR(1) = Format(JMONRD(1), "0000000") Else : JMONRDSTR(1) = Format(JMONRD(1), "+0000000")
+        If JMONRD(1) < 0 Then JMONRDSTR(1) = Format(JMONRD(1), "0000000") Else JMONRDSTR(1) = Format(JMONRD(1), "+0000000")
         XSD = JMONJD(1) + 0.5
         FINDDAY()
         DA = D
@@ -744,7 +745,7 @@ Module Module1
             C = I + BBX - 1
             JMONJD(I) = JMONJD(1) + JMONN(C - 1)
             JMONRD(I) = JMONRD(1) + JMONN(C - 1)
-            If JMONRD(I) < 0 Then JMONRDSTR(I) = Format(JMONRD(I), "0000000") Else : JMONRDSTR(I) = Format(JMONRD(I), "+0000000")
+            If JMONRD(I) < 0 Then JMONRDSTR(I) = Format(JMONRD(I), "0000000") Else JMONRDSTR(I) = Format(JMONRD(I), "+0000000")
             XSD = JMONJD(I) + 0.5
             FINDDAY()
             DA = D
@@ -756,7 +757,7 @@ Module Module1
 
             JMONDAY(I) = WD(DA)
             JMONGREG(I) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
-            If NUMMONTHS = 12 Then JMONNAME(I) = JMON(I) Else : JMONNAME(I) = JMON(I + 12)
+            If NUMMONTHS = 12 Then JMONNAME(I) = JMON(I) Else JMONNAME(I) = JMON(I + 12)
             JEWDATE(I) = JMONNAME(I) & " 1, " & Format(ROSHY, "0000")
 
             JMONJD(I) = Int(JMONJD(I))
@@ -775,7 +776,7 @@ Module Module1
         ' JMONN(X) is the number of days to Nisan 1. Nisan is month 7 in a common year and month 8
         ' in a leap year. Example: a 354-day year gives JMONN(6) = 177, and a 384-day year gives
         ' JMONN(43) = 207. P is then Nisan 15.
-        If NUMMONTHS = 13 Then X = BBX + 6 Else : X = BBX + 5
+        If NUMMONTHS = 13 Then X = BBX + 6 Else X = BBX + 5
         P = CRHM + JMONN(X) + 14
 
         XSD = Int(P) + 0.5
@@ -783,7 +784,7 @@ Module Module1
         DA = D
         HOLYJD(10) = Str(Int(XSD))
         HOLYRD(10) = Int(XSD) - RDATE
-        If HOLYRD(10) < 0 Then HOLYRDSTR(10) = Format(HOLYRD(10), "0000000") Else : HOLYRDSTR(10) = Format(HOLYRD(10), "+0000000")
+        If HOLYRD(10) < 0 Then HOLYRDSTR(10) = Format(HOLYRD(10), "0000000") Else HOLYRDSTR(10) = Format(HOLYRD(10), "+0000000")
         HOLYGD(10) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(10) = WD(DA)
         JCALSUB()
@@ -793,7 +794,7 @@ Module Module1
         DA = D
         HOLYJD(9) = Str(Int(XSD))
         HOLYRD(9) = Int(XSD) - RDATE
-        If HOLYRD(9) < 0 Then HOLYRDSTR(9) = Format(HOLYRD(9), "0000000") Else : HOLYRDSTR(9) = Format(HOLYRD(9), "+0000000")
+        If HOLYRD(9) < 0 Then HOLYRDSTR(9) = Format(HOLYRD(9), "0000000") Else HOLYRDSTR(9) = Format(HOLYRD(9), "+0000000")
         HOLYGD(9) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(9) = WD(DA)
         JCALSUB()
@@ -806,7 +807,7 @@ Module Module1
         DA = D
         HOLYJD(11) = Str(Int(XSD))
         HOLYRD(11) = Int(XSD) - RDATE
-        If HOLYRD(11) < 0 Then HOLYRDSTR(11) = Format(HOLYRD(11), "0000000") Else : HOLYRDSTR(11) = Format(HOLYRD(11), "+0000000")
+        If HOLYRD(11) < 0 Then HOLYRDSTR(11) = Format(HOLYRD(11), "0000000") Else HOLYRDSTR(11) = Format(HOLYRD(11), "+0000000")
         HOLYGD(11) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(11) = WD(DA)
         JCALSUB()
@@ -817,7 +818,7 @@ Module Module1
         DA = D
         HOLYJD(16) = Str(Int(XSD))
         HOLYRD(16) = Int(XSD) - RDATE
-        If HOLYRD(16) < 0 Then HOLYRDSTR(16) = Format(HOLYRD(16), "0000000") Else : HOLYRDSTR(16) = Format(HOLYRD(16), "+0000000")
+        If HOLYRD(16) < 0 Then HOLYRDSTR(16) = Format(HOLYRD(16), "0000000") Else HOLYRDSTR(16) = Format(HOLYRD(16), "+0000000")
         HOLYGD(16) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(16) = WD(DA)
         JCALSUB()
@@ -829,7 +830,7 @@ Module Module1
         DA = D
         HOLYJD(8) = Str(Int(XSD))
         HOLYRD(8) = Int(XSD) - RDATE
-        If HOLYRD(8) < 0 Then HOLYRDSTR(8) = Format(HOLYRD(8), "0000000") Else : HOLYRDSTR(8) = Format(HOLYRD(8), "+0000000")
+        If HOLYRD(8) < 0 Then HOLYRDSTR(8) = Format(HOLYRD(8), "0000000") Else HOLYRDSTR(8) = Format(HOLYRD(8), "+0000000")
         HOLYGD(8) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(8) = WD(DA)
         JCALSUB()
@@ -839,7 +840,7 @@ Module Module1
         DA = D
         HOLYJD(15) = Str(Int(XSD))
         HOLYRD(15) = Int(XSD) - RDATE
-        If HOLYRD(15) < 0 Then HOLYRDSTR(15) = Format(HOLYRD(15), "0000000") Else : HOLYRDSTR(15) = Format(HOLYRD(15), "+0000000")
+        If HOLYRD(15) < 0 Then HOLYRDSTR(15) = Format(HOLYRD(15), "0000000") Else HOLYRDSTR(15) = Format(HOLYRD(15), "+0000000")
         HOLYGD(15) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(15) = WD(DA)
         JCALSUB()
@@ -851,7 +852,7 @@ Module Module1
         DA = D
         HOLYJD(2) = Str(Int(XSD))
         HOLYRD(2) = Int(XSD) - RDATE
-        If HOLYRD(2) < 0 Then HOLYRDSTR(2) = Format(HOLYRD(2), "0000000") Else : HOLYRDSTR(2) = Format(HOLYRD(2), "+0000000")
+        If HOLYRD(2) < 0 Then HOLYRDSTR(2) = Format(HOLYRD(2), "0000000") Else HOLYRDSTR(2) = Format(HOLYRD(2), "+0000000")
         HOLYGD(2) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(2) = WD(DA)
         JCALSUB()
@@ -863,7 +864,7 @@ Module Module1
         DA = D
         HOLYJD(3) = Str(Int(XSD))
         HOLYRD(3) = Int(XSD) - RDATE
-        If HOLYRD(3) < 0 Then HOLYRDSTR(3) = Format(HOLYRD(3), "0000000") Else : HOLYRDSTR(3) = Format(HOLYRD(3), "+0000000")
+        If HOLYRD(3) < 0 Then HOLYRDSTR(3) = Format(HOLYRD(3), "0000000") Else HOLYRDSTR(3) = Format(HOLYRD(3), "+0000000")
         HOLYGD(3) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(3) = WD(DA)
         JCALSUB()
@@ -878,7 +879,7 @@ Module Module1
         DA = D
         HOLYJD(4) = Str(Int(XSD))
         HOLYRD(4) = Int(XSD) - RDATE
-        If HOLYRD(4) < 0 Then HOLYRDSTR(4) = Format(HOLYRD(4), "0000000") Else : HOLYRDSTR(4) = Format(HOLYRD(4), "+0000000")
+        If HOLYRD(4) < 0 Then HOLYRDSTR(4) = Format(HOLYRD(4), "0000000") Else HOLYRDSTR(4) = Format(HOLYRD(4), "+0000000")
         HOLYGD(4) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(4) = WD(DA)
         JCALSUB()
@@ -899,7 +900,7 @@ Module Module1
         DA = D
         HOLYJD(18) = Str(Int(XSD))
         HOLYRD(18) = Int(XSD) - RDATE
-        If HOLYRD(18) < 0 Then HOLYRDSTR(18) = Format(HOLYRD(18), "0000000") Else : HOLYRDSTR(18) = Format(HOLYRD(18), "+0000000")
+        If HOLYRD(18) < 0 Then HOLYRDSTR(18) = Format(HOLYRD(18), "0000000") Else HOLYRDSTR(18) = Format(HOLYRD(18), "+0000000")
         HOLYGD(18) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(18) = WD(DA)
         JCALSUB()
@@ -923,7 +924,7 @@ Module Module1
         End If
 
         HOLYRD(6) = Int(XSD) - RDATE
-        If HOLYRD(6) < 0 Then HOLYRDSTR(6) = Format(HOLYRD(6), "0000000") Else : HOLYRDSTR(6) = Format(HOLYRD(6), "+0000000")
+        If HOLYRD(6) < 0 Then HOLYRDSTR(6) = Format(HOLYRD(6), "0000000") Else HOLYRDSTR(6) = Format(HOLYRD(6), "+0000000")
         HOLYGD(6) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(6) = WD(DA)
         JCALSUB()
@@ -935,7 +936,7 @@ Module Module1
         DA = D
         HOLYJD(5) = Str(Int(XSD))
         HOLYRD(5) = Int(XSD) - RDATE
-        If HOLYRD(5) < 0 Then HOLYRDSTR(5) = Format(HOLYRD(5), "0000000") Else : HOLYRDSTR(5) = Format(HOLYRD(5), "+0000000")
+        If HOLYRD(5) < 0 Then HOLYRDSTR(5) = Format(HOLYRD(5), "0000000") Else HOLYRDSTR(5) = Format(HOLYRD(5), "+0000000")
         HOLYGD(5) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(5) = WD(DA)
         JCALSUB()
@@ -954,7 +955,7 @@ Module Module1
 
         HOLYJD(14) = Str(Int(XSD))
         HOLYRD(14) = Int(XSD) - RDATE
-        If HOLYRD(14) < 0 Then HOLYRDSTR(14) = Format(HOLYRD(14), "0000000") Else : HOLYRDSTR(14) = Format(HOLYRD(14), "+0000000")
+        If HOLYRD(14) < 0 Then HOLYRDSTR(14) = Format(HOLYRD(14), "0000000") Else HOLYRDSTR(14) = Format(HOLYRD(14), "+0000000")
         HOLYGD(14) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(14) = WD(DA)
         JCALSUB()
@@ -962,26 +963,26 @@ Module Module1
 
         ' Iyar is month 8 in a common year and month 9 in a leap year, and Iyar 5 is 4 days after
         ' its start.
-        If NUMMONTHS = 13 Then XSD = JMONJD(9) Else : XSD = JMONJD(8)
+        If NUMMONTHS = 13 Then XSD = JMONJD(9) Else XSD = JMONJD(8)
         XSD = Int(XSD) + 4 + 0.5
         FINDDAY()
         DA = D
         HOLYJD(13) = Str(Int(XSD))
         HOLYRD(13) = Int(XSD) - RDATE
-        If HOLYRD(13) < 0 Then HOLYRDSTR(13) = Format(HOLYRD(13), "0000000") Else : HOLYRDSTR(13) = Format(HOLYRD(13), "+0000000")
+        If HOLYRD(13) < 0 Then HOLYRDSTR(13) = Format(HOLYRD(13), "0000000") Else HOLYRDSTR(13) = Format(HOLYRD(13), "+0000000")
         HOLYGD(13) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(13) = WD(DA)
         JCALSUB()
         HOLYJEWD(13) = JEWMON
 
         ' Adar (month 6) or Adar II (month 7) plus 13 days gives the 14th.
-        If NUMMONTHS = 13 Then XSD = JMONJD(7) Else : XSD = JMONJD(6)
+        If NUMMONTHS = 13 Then XSD = JMONJD(7) Else XSD = JMONJD(6)
         XSD = Int(XSD) + 13 + 0.5
         FINDDAY()
         DA = D
         HOLYJD(7) = Str(Int(XSD))
         HOLYRD(7) = Int(XSD) - RDATE
-        If HOLYRD(7) < 0 Then HOLYRDSTR(7) = Format(HOLYRD(7), "0000000") Else : HOLYRDSTR(7) = Format(HOLYRD(7), "+0000000")
+        If HOLYRD(7) < 0 Then HOLYRDSTR(7) = Format(HOLYRD(7), "0000000") Else HOLYRDSTR(7) = Format(HOLYRD(7), "+0000000")
         HOLYGD(7) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(7) = WD(DA)
         JCALSUB()
