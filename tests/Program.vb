@@ -21,7 +21,7 @@ Module Program
         Dim folder As String = Path.Combine(Path.GetTempPath(), "cyrezo-tests-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
-        Dim lines As New List(Of String) From {zone.ToString()}
+        Dim lines As New List(Of String) From {zone & " "}
         For index As Integer = 0 To 19
             lines.Add(If(Array.IndexOf(unchecked, index) >= 0, " 0 ", " 1 "))
         Next
@@ -30,8 +30,8 @@ Module Program
     End Sub
 
     ''' <summary>Opens the main form anew: its Load runs READDEFAULTS and BEGIN.</summary>
-    Public Function StartProgram() As Global.CYREZO.frmmain
-        WriteDefaults(-6)
+    Public Function StartProgram(ByVal zone As Integer, ByVal ParamArray unchecked() As Integer) As Global.CYREZO.frmmain
+        WriteDefaults(zone, unchecked)
         Forms.frmmain = Nothing
         Forms.frmmain.Show()
         Return Forms.frmmain
@@ -46,5 +46,26 @@ Module Program
         form.txtyyyy.Text = yyyy
         form.cmdcompute.PerformClick()
         Return form
+    End Function
+
+    ''' <summary>
+    ''' Clicks a button whose handler ends in a MsgBox, and answers that box from a timer on this
+    ''' thread, which the box's own message loop runs.
+    ''' </summary>
+    Public Sub ClickAndAnswer(ByVal button As System.Windows.Forms.Button)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms
+                                       If open.Modal Then timer.Stop() : open.Close() : Exit For
+                                   Next
+                               End Sub
+        timer.Start()
+        button.PerformClick()
+        timer.Dispose()
+    End Sub
+
+    ''' <summary>The text of a form's control, wherever it sits in the form's panels.</summary>
+    Public Function Text(ByVal form As System.Windows.Forms.Form, ByVal name As String) As String
+        Return form.Controls.Find(name, True)(0).Text
     End Function
 End Module
