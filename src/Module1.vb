@@ -6,14 +6,14 @@
 Module Module1
     Public A, AA, CRH, CRHM, DP, FF, FROSHNM, FSD, JSD, LUNARMONTH, LYD, MOLADOTH, NMOLADOTH As Double
     Public NMT1, NMT2, NMT4, NMT5, NMT7, NMT8, NRHM, NSD, P, PFSD, PPC, PYSD, Q, RDATE, RYD, SD, SDRF As Double
-    Public XSD, XSDN, XX, YRF, YSD, ZX, ZZ, x2, x3, x7 As Double
+    Public TODAYJD, XSD, XSDN, XX, YRF, YSD, ZX, ZZ, x2, x3, x7 As Double
     Public x4, x5, x6 As Integer
     Public AY, AX, BB, BBX, C, CC, CD, COMPUTED, CY, D, DA, DD, DDR, DEH, DISPLAYSET, DJ As Integer
     Public EASTERCENT, EASTERDAY, EASTERMONTH, EASTREMAINDER, EE, EEX, ESC, FRF, GC, GOLDEN, GY, H As Integer
     Public HH3, HH4, HH5, HH6, HOLYR, I, IC, IM, IMON, IMONZ, JD, JDSET, JERUSALEM, JM, JNM, LN, LY, MJ, MM As Integer
     Public MONR, MULTIB, MULTIE, MS, NCY, NEWDAY, NGOLDEN, NJD, NLEAP, NLN, NMT3, NMT6, NUMMONTHS As Integer
     Public PGC, PGOLDEN, PJD, PLN, PM, PYLEN, RDD, RMM, ROSHY, RSD, RYY, SA, SB, SLY, TABYES As Integer
-    Public TEMPA, TEMPB, TEMPC, TEMPD, TEMPE, TEMPX, TIMEZONE, TODAYJD, WD2, X, XXD, YA As Integer
+    Public TEMPA, TEMPB, TEMPC, TEMPD, TEMPE, TEMPX, TIMEZONE, WD2, X, XXD, YA As Integer
     Public YEAR_RENAMED, YEAR_RENAMEDZ, YJ, YLEN, YR, YS, YY, YYY As Integer
     Public B, BL, C2, D2, DT, FILEOUT, FRFJD, FROSH, GMTIME, GPM, HH1, HH2, HH7, HH8, HH9, HPM2 As String
     Public JEWMON, JEWMONZ, JPM, PROSH, RDT, RESPONSE, TI, TIME1, TIME2, TIME3, TIME4 As String
@@ -993,7 +993,7 @@ Module Module1
         ' shown when NEWDAY is nonzero.
         XSD = Int(JSD) + 0.5
         TODAYJD = Int(JSD) + 0.5
-        TODAYRD = Format((Int(XSD) - RDATE), "+0000000")
+        If Int(XSD) - RDATE < 0 Then TODAYRD = Format((Int(XSD) - RDATE), "0000000") Else TODAYRD = Format((Int(XSD) - RDATE), "+0000000")
         XSD = Int(JSD) + 0.5
         FINDDAY()
         DA = D

@@ -134,6 +134,13 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ComputedHeaderShowsTheHalfDayAndANegativeReferenceDate()
+        ComputeDate("04", "16", "1948")
+        Assert.Equal("2432657.5", Forms.frmcomputed.lbljul.Text)
+        Assert.Equal("-0000028", Forms.frmcomputed.lblref.Text)
+    End Sub
+
+    <Fact>
     Public Sub ComputeRefusesMonth13AndDay0()
         ComputeDate("04", "15", "1948")
         Assert.Equal("ERR", ComputeDate("13", "01", "2000").txtmm.Text)
