@@ -1167,7 +1167,7 @@ Module Module1
         End If
     End Sub
     ''' <summary>
-    ''' Appends each line to the list box; existing items stay, so every call adds another copy.
+    ''' Fills the About list box with these lines.
     ''' </summary>
     Public Sub LOADABOUT()
         INFO(0) = ""
@@ -1231,6 +1231,7 @@ Module Module1
         INFO(58) = "     For more information go to:   http://www.jdcalendar.example"
         INFO(59) = ""
 
+        frmabout.List1.Items.Clear()
         For I = 0 To 59
             frmabout.List1.Items.Add(INFO(I))
         Next I
@@ -1293,6 +1294,7 @@ Module Module1
         RULES(52) = "     Feldheim Publishers, 1981, New York and Jerusalem" & ChrW(160) & " [ISBN# 0-87306-288-4]. "
         RULES(53) = ""
 
+        frmRules.List1.Items.Clear()
         For I = 0 To 53
             frmRules.List1.Items.Add(RULES(I))
         Next I

@@ -4,7 +4,7 @@ Friend Class frmabout
 	Inherits System.Windows.Forms.Form
 
 	Private Sub cmdclose_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdclose.Click
-		' Hidden, not closed: LOADABOUT fills List1 once, at start.
+		' Hidden, not closed: LOADABOUT fills List1 only when BEGIN runs.
 		Me.Hide()
 	End Sub
 End Class

@@ -57,6 +57,9 @@ Public Class JobTests
         defaults.CheckBox6.CheckState = System.Windows.Forms.CheckState.Unchecked
         ClickAndAnswer(defaults.cmdsave)
         defaults.Hide()
+        ' BEGIN reloads About and Rules; each line shows once.
+        Assert.Equal(60, Forms.frmabout.List1.Items.Count)
+        Assert.Equal(54, Forms.frmRules.List1.Items.Count)
         Dim saved = File.ReadAllLines("DEFAULTS.TXT")
         Assert.Equal(22, saved.Length)
         Assert.Equal({"-5 ", " 0 ", " 1 ", " 1 ", " 1 ", " 1 ", " 0 ", " 1 "}, saved.Take(8).ToArray())
