@@ -312,13 +312,13 @@ Module Module1
         Dim REMAIN19 As Integer = YYY Mod 19 'golden number less one
         Dim REPLY As String
         ' Dates before 1582 use the Julian-calendar formula; later years use the Gregorian one
-        ' with century corrections. The test is on YY while the cycle values come from YYY, and
-        ' YYY may be YY + 1.
+        ' with century corrections. The test is on YY while the cycle and weekday values come
+        ' from YYY, and YYY may be YY + 1.
         If YY < 1582 Then
             TEMPA = (225 - 11 * REMAIN19) Mod 30 + 21
             TEMPB = (TEMPA - 19) Mod 7
             TEMPC = (40 - CENTURY) Mod 7
-            TEMPX = YY Mod 100
+            TEMPX = YYY Mod 100
             TEMPD = (TEMPX + TEMPX \ 4) Mod 7
             TEMPE = ((20 - TEMPB - TEMPC - TEMPD) Mod 7) + 1
             EASTERDAY = TEMPA + TEMPE

@@ -63,6 +63,7 @@ Friend Class frmmain
         If Microsoft.VisualBasic.Right(HH2, 1) = ":" Then HH2 = Microsoft.VisualBasic.Left(HH2, 2)
         HH3 = Val(HH2)
         HH4 = HH3
+        If HH3 = 0 Then HH4 = 12
         If HH3 > 12 Then
             HH4 = HH3 - 12
             PM = 1
@@ -77,18 +78,23 @@ Friend Class frmmain
             DISPLAYSET = 1
         End If
         HH5 = HH3 + JERUSALEM
+        If HH5 < 0 Then HH5 = HH5 + 24
         If HH5 > 23 Or HH5 < 12 Then
             JPM = " A.M."
             If HH5 > 23 Then HH5 = HH5 - 24
+            If HH5 = 0 Then HH5 = 12
         Else
             JPM = " P.M."
             If HH5 > 12 Then HH5 = HH5 - 12
         End If
-        ' Greenwich hour is local minus TIMEZONE. With -6, 20:00 local gives 26, wrapped to 2 A.M.
+        ' Greenwich hour is local minus TIMEZONE. With -6, 20:00 local gives 26, wrapped to 2 A.M.;
+        ' with +3, 01:00 local gives -2, wrapped to 10 P.M.
         HH6 = HH3 + (Val(Trim(TIMEZONE)) * -1)
+        If HH6 < 0 Then HH6 = HH6 + 24
         If HH6 > 23 Or HH6 < 12 Then
             GPM = " A.M."
             If HH6 > 23 Then HH6 = HH6 - 24
+            If HH6 = 0 Then HH6 = 12
         Else
             GPM = " P.M."
             If HH6 > 12 Then HH6 = HH6 - 12

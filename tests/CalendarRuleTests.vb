@@ -23,6 +23,14 @@ Public Class CalendarRuleTests
         Assert.Equal("01 Nisan", Forms.frmcompjcal.lblJewM08.Text)
     End Sub
 
+    <Fact>
+    Public Sub EasterBefore1582TakesItsWeekdayFromTheEasterYear()
+        ' Hebrew year 5261 holds Jan. 1, 1501; Julian Easter 1501 is April 11 (day 2269398).
+        ComputeDate("10", "15", "1500")
+        Dim holy = Forms.frmcomputed
+        Assert.Equal({"2269398", "2269447"}, {holy.lblJulD12.Text, holy.lblJulD17.Text})
+    End Sub
+
     ''' <summary>Next year's Rosh Hashanah is postponed by the rules of next year's place in the cycle.</summary>
     <Theory>
     <InlineData("2004", "2453647", "10/04/+2005", 383)>

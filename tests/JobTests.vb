@@ -32,6 +32,29 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub ClocksWrapAnHourBeforeMidnightToThePreviousDay()
+        ' Local 00:xx with the zone at +3: Jerusalem is 11 P.M., Greenwich 9 P.M.
+        If Date.UtcNow.Minute = 59 And Date.UtcNow.Second >= 57 Then Threading.Thread.Sleep(4000)
+        Dim offset As Integer = (24 - Date.UtcNow.Hour) Mod 24
+        If offset > 12 Then offset -= 24
+        Dim zone As String = Environment.GetEnvironmentVariable("TZ")
+        Environment.SetEnvironmentVariable("TZ", "Etc/GMT" & (-offset).ToString("+0;-0"))
+        TimeZoneInfo.ClearCachedData()
+        Try
+            Dim main = StartProgram(3)
+            Dim ticks As Date = Date.UtcNow.AddSeconds(0.8)
+            Do While Date.UtcNow < ticks
+                System.Windows.Forms.Application.DoEvents()
+            Loop
+            Assert.Matches("^11:..:.. P\.M\.$", main.lbljer.Text)
+            Assert.Matches("^09:..:.. P\.M\.$", main.lblgmt.Text)
+        Finally
+            Environment.SetEnvironmentVariable("TZ", zone)
+            TimeZoneInfo.ClearCachedData()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AboutAndRulesListTheirLines()
         Forms.frmabout = Nothing
         Forms.frmRules = Nothing
@@ -168,6 +191,12 @@ Public Class JobTests
         StartProgram(-6, 5)
         Dim multi = Forms.frmhdmulti
         multi.Show()
+        ' A tab field that isn't a number throws, and each button's file is closed for the next save.
+        multi.txttab.Text = "x"
+        For Each button In {multi.cmdsave, multi.cmdmonths, multi.cmdsavenm}
+            multi.txtfileout.Text = button.Name & "x.txt"
+            Assert.Throws(Of InvalidCastException)(Sub() button.PerformClick())
+        Next
         ' Columns: a header, then each year's rows and the blank line of PRINTYN(0).
         Dim holy = SaveYears(multi.cmdsave, "0")
         Assert.Equal(2 + 2 * (18 + 1), holy.Length)
