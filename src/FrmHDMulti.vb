@@ -78,16 +78,16 @@ Friend Class frmhdmulti
 
     Private Sub cmdsave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdsave.Click
         Dim FILEOUT
-        Dim Pskt As Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
-        Pskt = New Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
+        Dim PRINTER As Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
+        PRINTER = New Microsoft.VisualBasic.PowerPacks.Printing.Compatibility.VB6.Printer
         FILEOUT = txtfileout.Text
         FileOpen(3, FILEOUT, OpenMode.Output)
         Try
             MULTIB = Val(txtbegin.Text)
             MULTIE = Val(txtend.Text)
 
-            Pskt.Orientation = 1
-            Pskt.FontSize = 8
+            PRINTER.Orientation = 1
+            PRINTER.FontSize = 8
 
             TABYES = txttab.Text
             If TABYES = 0 Then

@@ -14,7 +14,7 @@ Module Module1
     Public MONR, MULTIB, MULTIE, MS, NCY, NEWDAY, NGOLDEN, NJD, NLEAP, NLN, NMT3, NMT6, NUMMONTHS As Integer
     Public PGC, PGOLDEN, PJD, PLN, PM, PYLEN, RDD, RMM, ROSHY, RSD, RYY, SA, SB, SLY, TABYES As Integer
     Public TEMPA, TEMPB, TEMPC, TEMPD, TEMPE, TEMPX, TIMEZONE, WD2, X, XXD, YA As Integer
-    Public YEAR_RENAMED, YEAR_RENAMEDZ, YJ, YLEN, YR, YS, YY, YYY As Integer
+    Public JEWYEAR, JEWYEARZ, YJ, YLEN, YR, YS, YY, YYY As Integer
     Public B, BL, C2, D2, DT, FILEOUT, FRFJD, FROSH, GMTIME, GPM, HH1, HH2, HH7, HH8, HH9, HPM2 As String
     Public JEWMON, JEWMONZ, JPM, PROSH, RDT, RESPONSE, TI, TIME1, TIME2, TIME3, TIME4 As String
     Public TODAYRD, TODAYGREG, TODAYDAY, TODAYJEWISH, TODAYJEWISHN As String
@@ -251,7 +251,6 @@ Module Module1
         D2 = Mid(DT, 4, 2)
         If Left(D2, 1) = "0" Then D2 = " " + Right(D2, 1)
         DT = B + D2 + C2
-        A = A
     End Sub
     ''' <summary>
     ''' Applies the Rosh Hashanah postponement rules to CRH, the mean new moon as a fractional
@@ -298,7 +297,7 @@ Module Module1
             GoTo 1
         End If
 
-1:      I = I
+1:
     End Sub
     ''' <summary>
     ''' Computes modern Easter Sunday and Pentecost 49 days later for Gregorian year YYY, then fills
@@ -615,7 +614,6 @@ Module Module1
                         XX = XX + 6939.689621913
                     Next I
                 End If
-                A = SDRF - XX
                 ' The backward search ends at the first cycle start at or before JSD.
                 If JSD >= SDRF - XX Then MOLADOTH = SDRF - XX : GC = 302 - (C + 1) : GY = 5720 - (C + 1) * 19 : X = 1 Else X = 0
                 C = C + 1
@@ -626,7 +624,6 @@ Module Module1
         CRHM = MOLADOTH
         If JSD > MOLADOTH Then
             For I = 1 To 19
-                A = MOLADOTH + NYJ(I) + NLJ(I)
                 If JSD >= MOLADOTH + NYJ(I) + NLJ(I) Then
                     PGOLDEN = I
                     CRHM = MOLADOTH + NYJ(I) + NLJ(I)
@@ -654,7 +651,6 @@ Module Module1
         HOLYJD(1) = Str(Int(XSD))
         HOLYGD(1) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(1) = WD(DA)
-        A = DEH
         ' Next year's mean new moon. The difference of the two offsets is the length of the
         ' current mean year, RYD or LYD. Example: year 3 is leap, so NLJ(4) - NLJ(3) adds
         ' 383.897723755 and the NYJ difference adds 0. PGOLDEN = 19 reads entry 20.
@@ -677,7 +673,6 @@ Module Module1
         If HOLYRD(19) < 0 Then HOLYRDSTR(19) = Format(HOLYRD(19), "0000000") Else HOLYRDSTR(19) = Format(HOLYRD(19), "+0000000")
         HOLYGD(19) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(19) = WD(DA)
-        B = DEH
         FRF = Int(NRHM - RDATE)
         FRFJD = Str(Int(NRHM))
         XSD = Int(NRHM) + 0.5
@@ -1108,22 +1103,22 @@ Module Module1
         ' Dates on or after the next Tishri 1 count in year ROSHY + 1. Days are counted from that
         ' start, which is day 01.
         If IMON = NUMMONTHS + 1 Then
-            YEAR_RENAMED = ROSHY + 1
+            JEWYEAR = ROSHY + 1
             JEWMON = "07 Tishri " & Format((Int(XSD) - Int(JMONJD(IMON)) + 1), "00") & _
-            ", " & Format(YEAR_RENAMED, "0000")
+            ", " & Format(JEWYEAR, "0000")
         Else
-            YEAR_RENAMED = ROSHY
-            JEWMON = JMONNAME(IMON) & " " & Format((Int(XSD) - Int(JMONJD(IMON)) + 1), "00") & ", " & Format(YEAR_RENAMED, "0000")
+            JEWYEAR = ROSHY
+            JEWMON = JMONNAME(IMON) & " " & Format((Int(XSD) - Int(JMONJD(IMON)) + 1), "00") & ", " & Format(JEWYEAR, "0000")
         End If
 
         If COMPUTED = 0 Then
             If IMONZ = NUMMONTHS + 1 Then
-                YEAR_RENAMEDZ = ROSHY + 1
+                JEWYEARZ = ROSHY + 1
                 JEWMONZ = "07 Tishri " & Format((Int(XSDN) - Int(JMONJD(IMONZ)) + 1), "00") & _
-                ", " & Format(YEAR_RENAMEDZ, "0000")
+                ", " & Format(JEWYEARZ, "0000")
             Else
-                YEAR_RENAMEDZ = ROSHY
-                JEWMONZ = JMONNAME(IMONZ) & " " & Format((Int(XSDN) - Int(JMONJD(IMONZ)) + 1), "00") & ", " & Format(YEAR_RENAMEDZ, "0000")
+                JEWYEARZ = ROSHY
+                JEWMONZ = JMONNAME(IMONZ) & " " & Format((Int(XSDN) - Int(JMONJD(IMONZ)) + 1), "00") & ", " & Format(JEWYEARZ, "0000")
             End If
         End If
     End Sub

@@ -24,7 +24,7 @@ Friend Class frmdispholy
 
     End Sub
 
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblHoly00.Click
+    Private Sub lblHoly00_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblHoly00.Click
 
     End Sub
 
