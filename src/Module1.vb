@@ -398,7 +398,7 @@ Module Module1
 
         FINDDAY()
         DA = D
-        HOLYJDSTR(12) = (Str(Int(XSD)))
+        HOLYJDSTR(12) = Str(Int(XSD))
         HOLYJD(12) = Int(XSD)
         HOLYRD(12) = Int(XSD) - RDATE
         If HOLYRD(12) < 0 Then HOLYRDSTR(12) = Format(HOLYRD(12), "0000000") Else HOLYRDSTR(12) = Format(HOLYRD(12), "+0000000")
@@ -409,7 +409,6 @@ Module Module1
         XSD = Int(XSD) + 0.5 + 49 'add 49 days to get easter pentecost date
         FINDDAY()
         DA = D
-        HOLYJD(17) = Str(Int(XSD))
         HOLYJD(17) = Int(XSD)
         HOLYRD(17) = Int(XSD) - RDATE
         If HOLYRD(17) < 0 Then HOLYRDSTR(17) = Format(HOLYRD(17), "0000000") Else HOLYRDSTR(17) = Format(HOLYRD(17), "+0000000")
@@ -593,10 +592,10 @@ Module Module1
             GY = 5720
             GC = 302
             Do While X = 0
-                XX = 6939.689621913
+                XX = PPC
                 If C > 0 Then
                     For I = 1 To C
-                        XX = XX + 6939.689621913
+                        XX = XX + PPC
                     Next I
                 End If
                 ' The forward search ends with X = 1 once JSD falls short of the next cycle start.
@@ -608,10 +607,10 @@ Module Module1
             C = 0
             X = 0
             Do While X = 0
-                XX = 6939.689621913
+                XX = PPC
                 If C > 0 Then
                     For I = 1 To C
-                        XX = XX + 6939.689621913
+                        XX = XX + PPC
                     Next I
                 End If
                 ' The backward search ends at the first cycle start at or before JSD.
@@ -648,7 +647,7 @@ Module Module1
         DA = D
         HOLYRD(1) = Int(XSD) - RDATE
         If HOLYRD(1) < 0 Then HOLYRDSTR(1) = Format(HOLYRD(1), "0000000") Else HOLYRDSTR(1) = Format(HOLYRD(1), "+0000000")
-        HOLYJD(1) = Str(Int(XSD))
+        HOLYJD(1) = Int(XSD)
         HOLYGD(1) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
         HOLYWD(1) = WD(DA)
         ' Next year's mean new moon. The difference of the two offsets is the length of the
@@ -668,7 +667,7 @@ Module Module1
         XSD = Int(NRHM) + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(19) = Str(Int(XSD))
+        HOLYJD(19) = Int(XSD)
         HOLYRD(19) = Int(XSD) - RDATE
         If HOLYRD(19) < 0 Then HOLYRDSTR(19) = Format(HOLYRD(19), "0000000") Else HOLYRDSTR(19) = Format(HOLYRD(19), "+0000000")
         HOLYGD(19) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -777,7 +776,7 @@ Module Module1
         XSD = Int(P) + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(10) = Str(Int(XSD))
+        HOLYJD(10) = Int(XSD)
         HOLYRD(10) = Int(XSD) - RDATE
         If HOLYRD(10) < 0 Then HOLYRDSTR(10) = Format(HOLYRD(10), "0000000") Else HOLYRDSTR(10) = Format(HOLYRD(10), "+0000000")
         HOLYGD(10) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -787,7 +786,7 @@ Module Module1
         XSD = Int(P) - 1 + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(9) = Str(Int(XSD))
+        HOLYJD(9) = Int(XSD)
         HOLYRD(9) = Int(XSD) - RDATE
         If HOLYRD(9) < 0 Then HOLYRDSTR(9) = Format(HOLYRD(9), "0000000") Else HOLYRDSTR(9) = Format(HOLYRD(9), "+0000000")
         HOLYGD(9) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -800,7 +799,7 @@ Module Module1
         XSD = Int(XSD) + 7 + 0.5 - DA
         FINDDAY()
         DA = D
-        HOLYJD(11) = Str(Int(XSD))
+        HOLYJD(11) = Int(XSD)
         HOLYRD(11) = Int(XSD) - RDATE
         If HOLYRD(11) < 0 Then HOLYRDSTR(11) = Format(HOLYRD(11), "0000000") Else HOLYRDSTR(11) = Format(HOLYRD(11), "+0000000")
         HOLYGD(11) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -811,7 +810,7 @@ Module Module1
         XSD = Int(XSD) + 49 + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(16) = Str(Int(XSD))
+        HOLYJD(16) = Int(XSD)
         HOLYRD(16) = Int(XSD) - RDATE
         If HOLYRD(16) < 0 Then HOLYRDSTR(16) = Format(HOLYRD(16), "0000000") Else HOLYRDSTR(16) = Format(HOLYRD(16), "+0000000")
         HOLYGD(16) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -823,7 +822,7 @@ Module Module1
         XSD = Int(P) - 14 + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(8) = Str(Int(XSD))
+        HOLYJD(8) = Int(XSD)
         HOLYRD(8) = Int(XSD) - RDATE
         If HOLYRD(8) < 0 Then HOLYRDSTR(8) = Format(HOLYRD(8), "0000000") Else HOLYRDSTR(8) = Format(HOLYRD(8), "+0000000")
         HOLYGD(8) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -833,7 +832,7 @@ Module Module1
         XSD = Int(P) + 0.5 + 50 'add 50 days to get shavouth date
         FINDDAY()
         DA = D
-        HOLYJD(15) = Str(Int(XSD))
+        HOLYJD(15) = Int(XSD)
         HOLYRD(15) = Int(XSD) - RDATE
         If HOLYRD(15) < 0 Then HOLYRDSTR(15) = Format(HOLYRD(15), "0000000") Else HOLYRDSTR(15) = Format(HOLYRD(15), "+0000000")
         HOLYGD(15) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -845,7 +844,7 @@ Module Module1
         XSD = Int(CRHM) + 9 + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(2) = Str(Int(XSD))
+        HOLYJD(2) = Int(XSD)
         HOLYRD(2) = Int(XSD) - RDATE
         If HOLYRD(2) < 0 Then HOLYRDSTR(2) = Format(HOLYRD(2), "0000000") Else HOLYRDSTR(2) = Format(HOLYRD(2), "+0000000")
         HOLYGD(2) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -857,7 +856,7 @@ Module Module1
         XSD = Int(CRHM) + 14 + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(3) = Str(Int(XSD))
+        HOLYJD(3) = Int(XSD)
         HOLYRD(3) = Int(XSD) - RDATE
         If HOLYRD(3) < 0 Then HOLYRDSTR(3) = Format(HOLYRD(3), "0000000") Else HOLYRDSTR(3) = Format(HOLYRD(3), "+0000000")
         HOLYGD(3) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -872,7 +871,7 @@ Module Module1
         XSD = Int(Q) + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(4) = Str(Int(XSD))
+        HOLYJD(4) = Int(XSD)
         HOLYRD(4) = Int(XSD) - RDATE
         If HOLYRD(4) < 0 Then HOLYRDSTR(4) = Format(HOLYRD(4), "0000000") Else HOLYRDSTR(4) = Format(HOLYRD(4), "+0000000")
         HOLYGD(4) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -893,7 +892,7 @@ Module Module1
         XSD = Int(Q) + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(18) = Str(Int(XSD))
+        HOLYJD(18) = Int(XSD)
         HOLYRD(18) = Int(XSD) - RDATE
         If HOLYRD(18) < 0 Then HOLYRDSTR(18) = Format(HOLYRD(18), "0000000") Else HOLYRDSTR(18) = Format(HOLYRD(18), "+0000000")
         HOLYGD(18) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -906,16 +905,16 @@ Module Module1
         XSD = Int(JSD) - JD + 1 + 0.5  'back up to jan. 1, jd+1 to include jd 1
         FINDDAY()
         DA = D
-        HOLYJD(6) = Str(Int(XSD))
+        HOLYJD(6) = Int(XSD)
         YYY = YY
         ' When Tishri 1 falls after that Jan. 1, the Jan. 1 inside this Hebrew year is the next
         ' one, 365 + LY days later. YYY becomes YY + 1 for EASTERC.
-        If Val(Trim(HOLYJD(1))) > Val(Trim(HOLYJD(6))) Then
+        If HOLYJD(1) > HOLYJD(6) Then
             YYY = YY + 1
             XSD = Int(JSD) - JD + 1 + 0.5 + 365 + LY
             FINDDAY()
             DA = D
-            HOLYJD(6) = Str(Int(XSD))
+            HOLYJD(6) = Int(XSD)
         End If
 
         HOLYRD(6) = Int(XSD) - RDATE
@@ -929,7 +928,7 @@ Module Module1
         XSD = Int(XSD) - 7 + 0.5   'back up 7 days from new years
         FINDDAY()
         DA = D
-        HOLYJD(5) = Str(Int(XSD))
+        HOLYJD(5) = Int(XSD)
         HOLYRD(5) = Int(XSD) - RDATE
         If HOLYRD(5) < 0 Then HOLYRDSTR(5) = Format(HOLYRD(5), "0000000") Else HOLYRDSTR(5) = Format(HOLYRD(5), "+0000000")
         HOLYGD(5) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -948,7 +947,7 @@ Module Module1
         Loop
         If DJ = 13 Then XSD = XSD + 1 : FINDDAY() : DA = D
 
-        HOLYJD(14) = Str(Int(XSD))
+        HOLYJD(14) = Int(XSD)
         HOLYRD(14) = Int(XSD) - RDATE
         If HOLYRD(14) < 0 Then HOLYRDSTR(14) = Format(HOLYRD(14), "0000000") Else HOLYRDSTR(14) = Format(HOLYRD(14), "+0000000")
         HOLYGD(14) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -962,7 +961,7 @@ Module Module1
         XSD = Int(XSD) + 4 + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(13) = Str(Int(XSD))
+        HOLYJD(13) = Int(XSD)
         HOLYRD(13) = Int(XSD) - RDATE
         If HOLYRD(13) < 0 Then HOLYRDSTR(13) = Format(HOLYRD(13), "0000000") Else HOLYRDSTR(13) = Format(HOLYRD(13), "+0000000")
         HOLYGD(13) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -975,7 +974,7 @@ Module Module1
         XSD = Int(XSD) + 13 + 0.5
         FINDDAY()
         DA = D
-        HOLYJD(7) = Str(Int(XSD))
+        HOLYJD(7) = Int(XSD)
         HOLYRD(7) = Int(XSD) - RDATE
         If HOLYRD(7) < 0 Then HOLYRDSTR(7) = Format(HOLYRD(7), "0000000") Else HOLYRDSTR(7) = Format(HOLYRD(7), "+0000000")
         HOLYGD(7) = Format(MJ, "00") & "/" & Format(DJ, "00") & "/" & Format(YJ, "+0000")
@@ -1038,7 +1037,7 @@ Module Module1
         ' Each further new moon is one LUNARMONTH after the one before. The series starts from the
         ' mean Tishri new moon, not the postponed date.
         For I = 2 To NUMMONTHS
-            NEWMOON(I) = NEWMOON(I - 1) + 29.530594135
+            NEWMOON(I) = NEWMOON(I - 1) + LUNARMONTH
             NMT1 = NEWMOON(I) - Int(NEWMOON(I))
             NMT2 = NMT1 * 24
             NMT3 = Int(NMT2)
@@ -1366,7 +1365,7 @@ Module Module1
 
 9999:
         FileClose()
-        TIMEZONE = "-6"
+        TIMEZONE = -6
         For I = 0 To 19
             PRINTYN(I) = 1
         Next I

@@ -54,9 +54,9 @@ Friend Class frmmain
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
         ' Hours to add for Jerusalem, taken as two ahead of Greenwich. With TIMEZONE -6 this is 8,
         ' so 15:00 local shows 11 P.M.
-        JERUSALEM = 2 + (Val(Trim(TIMEZONE)) * -1)
+        JERUSALEM = 2 + (TIMEZONE * -1)
         PM = 0
-        GMTIME = Val(Trim(TIMEZONE))
+        GMTIME = TIMEZONE
         TIME1 = TimeString
         HH1 = Microsoft.VisualBasic.Right(TIME1, 6)
         HH2 = Microsoft.VisualBasic.Left(TIME1, 2)
@@ -89,7 +89,7 @@ Friend Class frmmain
         End If
         ' Greenwich hour is local minus TIMEZONE. With -6, 20:00 local gives 26, wrapped to 2 A.M.;
         ' with +3, 01:00 local gives -2, wrapped to 10 P.M.
-        HH6 = HH3 + (Val(Trim(TIMEZONE)) * -1)
+        HH6 = HH3 + (TIMEZONE * -1)
         If HH6 < 0 Then HH6 = HH6 + 24
         If HH6 > 23 Or HH6 < 12 Then
             GPM = " A.M."
